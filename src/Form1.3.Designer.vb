@@ -1,0 +1,53 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripLabel6 As ToolStripLabel
+    Friend WithEvents Label18 As Label
+    Friend WithEvents DateTimePicker1 As DateTimePicker
+    Friend WithEvents RichTextBox1 As RichTextBox
+    Friend WithEvents ToolStripButton1 As ToolStripButton
+    Friend WithEvents SaveFileDialog1 As SaveFileDialog
+    Friend WithEvents Label19 As Label
+    Friend WithEvents Panel5 As Panel
+    Friend WithEvents ToolStrip4 As ToolStrip
+    Friend WithEvents Button10 As Button
+    Friend WithEvents Button11 As Button
+    Friend WithEvents Label20 As Label
+    Friend WithEvents Panel6 As Panel
+    Friend WithEvents RichTextBox3 As RichTextBox
+    Friend WithEvents ToolStrip5 As ToolStrip
+    Friend WithEvents ToolStripLabel7 As ToolStripLabel
+    Friend WithEvents ToolStripButton4 As ToolStripButton
+    Friend WithEvents ToolStripButton5 As ToolStripButton
+    Friend WithEvents ToolStripButton8 As ToolStripButton
+    Friend WithEvents ToolStripButton9 As ToolStripButton
+    Friend WithEvents ToolStripButton10 As ToolStripButton
+    Friend WithEvents ToolStripButton11 As ToolStripButton
+    Friend WithEvents Panel7 As Panel
+    Friend WithEvents ToolStrip6 As ToolStrip
+    Friend WithEvents WebView21 As Microsoft.Web.WebView2.WinForms.WebView2
+    Friend WithEvents Panel8 As Panel
+    Friend WithEvents Label28 As Label
+    Friend WithEvents ToolStripButton12 As ToolStripButton
+    Friend WithEvents ToolStripLabel1 As ToolStripLabel
+    Friend WithEvents ToolStripButton3 As ToolStripButton
+    Friend WithEvents ToolStripLabel3 As ToolStripLabel
+    Friend WithEvents Panel9 As Panel
+    Friend WithEvents WebView23 As Microsoft.Web.WebView2.WinForms.WebView2
+    Friend WithEvents ToolStrip7 As ToolStrip
+    Friend WithEvents ToolStripButton6 As ToolStripButton
+    Friend WithEvents ToolStripButton13 As ToolStripButton
+    Friend WithEvents Panel10 As Panel
+    Friend WithEvents WebView24 As Microsoft.Web.WebView2.WinForms.WebView2
+    Friend WithEvents ToolStrip8 As ToolStrip
+    Friend WithEvents ToolStripButton14 As ToolStripButton
+    Friend WithEvents ToolStripLabel8 As ToolStripLabel
+    Friend WithEvents ToolStripButton15 As ToolStripButton
+    Friend WithEvents Panel11 As Panel
+    Friend WithEvents WebView25 As Microsoft.Web.WebView2.WinForms.WebView2
+    Friend WithEvents ToolStripButton16 As ToolStripButton
+    Friend WithEvents ToolStripButton17 As ToolStripButton
+    Friend WithEvents ToolStripButton18 As ToolStripButton
+    Friend WithEvents ToolStripButton21 As ToolStripButton
+    Friend WithEvents ToolStripButton20 As ToolStripButton
+End Class
