@@ -46,7 +46,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         Try
-            Dim linecount As Long
+            Dim linecount As Integer
             Dim copycounter As Long = 0
             linecount = 0
             Do

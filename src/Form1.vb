@@ -44,6 +44,10 @@ Partial Public Class Form1
     ''' </summary>
     Dim lblCounter
     ''' <summary>
+    ''' The number of answers given, shown in Label27.
+    ''' </summary>
+    Dim b As Integer
+    ''' <summary>
     ''' Shared, so one generator is created per process and every Form1 instance draws from the same
     ''' sequence. Random is not thread-safe, so call it from one thread only.
     ''' </summary>
