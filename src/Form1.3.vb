@@ -79,7 +79,7 @@ Partial Public Class Form1
 
     Private Sub TextBox10_Click(sender As Object, e As EventArgs) Handles TextBox10.Click
         Try
-            TextBox10.BackColor = Color.Transparent
+            TextBox10.BackColor = SystemColors.Window
         Catch ex As Exception
         End Try
 
@@ -87,7 +87,7 @@ Partial Public Class Form1
 
     Private Sub TextBox6_TextChanged(sender As Object, e As EventArgs) Handles TextBox6.TextChanged
         Try
-            TextBox6.BackColor = Color.Transparent
+            TextBox6.BackColor = SystemColors.Window
         Catch ex As Exception
         End Try
 
@@ -95,7 +95,7 @@ Partial Public Class Form1
 
     Private Sub TextBox7_TextChanged(sender As Object, e As EventArgs) Handles TextBox7.TextChanged
         Try
-            TextBox7.BackColor = Color.Transparent
+            TextBox7.BackColor = SystemColors.Window
         Catch ex As Exception
         End Try
 
@@ -103,7 +103,7 @@ Partial Public Class Form1
     Private Sub TextBox5_TextChanged(sender As Object, e As EventArgs) Handles TextBox5.TextChanged
 
         Try
-            TextBox5.BackColor = Color.Transparent
+            TextBox5.BackColor = SystemColors.Window
         Catch ex As Exception
         End Try
     End Sub
