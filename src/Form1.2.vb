@@ -224,18 +224,18 @@ Partial Public Class Form1
             RichTextBox1.Text = Ok
 
 
-            ' Find selects the next occurrence at or after q. Moving q one past that match lets
-            ' the loop stop after the last occurrence.
+            ' Find gives the next occurrence at or after q, which is then selected. Moving q one
+            ' past that match lets the loop stop after the last occurrence.
             While q < RichTextBox1.Text.LastIndexOf("Fel") + 1
-                RichTextBox1.Find("Fel", q, RichTextBox1.TextLength, 0)
+                RichTextBox1.Select(RichTextBox1.Find("Fel", q, RichTextBox1.TextLength, 0), 3)
 
                 RichTextBox1.SelectionBackColor = Color.Transparent
                 q = RichTextBox1.Text.IndexOf("Fel", q) + 1
                 RichTextBox1.SelectionColor = Color.Red
             End While
-            ' q keeps the value left by the first loop.
+            q = 0
             While q < RichTextBox1.Text.LastIndexOf("Rätt") + 1
-                RichTextBox1.Find("Rätt", q, RichTextBox1.TextLength, 0)
+                RichTextBox1.Select(RichTextBox1.Find("Rätt", q, RichTextBox1.TextLength, 0), 4)
 
                 RichTextBox1.SelectionBackColor = Color.Transparent
                 q = RichTextBox1.Text.IndexOf("Rätt", q) + 1
