@@ -315,6 +315,7 @@ Partial Public Class Form1
             ' Only a plain Enter matches, because KeyData includes modifiers, so Shift+Enter does
             ' nothing.
             If e.KeyData = Keys.Enter Then
+                ToolStripComboBox1.Items.Add(ToolStripComboBox1.Text)
                 ToolStripComboBox1.Sorted = True
                 ' After sorting, each later item equal to item j is removed. Short counters limit
                 ' this to 32767 items. With zero or one item the loop does not run.
