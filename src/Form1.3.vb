@@ -200,7 +200,13 @@ Partial Public Class Form1
     Private Sub RichTextBox3_LinkClicked(sender As Object, e As LinkClickedEventArgs) Handles RichTextBox3.LinkClicked
         Try
             ' On .NET 9, UseShellExecute must be True for a link to open in the default handler.
-            Process.Start(New ProcessStartInfo(e.LinkText) With {.UseShellExecute = True})
+            ' Mono on Linux finds the default handler, xdg-open, that way but never starts it, so
+            ' there xdg-open is started directly.
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                Process.Start(New ProcessStartInfo("xdg-open", """" & e.LinkText & """") With {.UseShellExecute = False})
+            Else
+                Process.Start(New ProcessStartInfo(e.LinkText) With {.UseShellExecute = True})
+            End If
         Catch ex As Exception
         End Try
     End Sub
