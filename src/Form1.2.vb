@@ -233,7 +233,7 @@ Partial Public Class Form1
                 q = RichTextBox1.Text.IndexOf("Fel", q) + 1
                 RichTextBox1.SelectionColor = Color.Red
             End While
-            q = 0
+            ' q keeps the value left by the first loop.
             While q < RichTextBox1.Text.LastIndexOf("Rätt") + 1
                 RichTextBox1.Select(RichTextBox1.Find("Rätt", q, RichTextBox1.TextLength, 0), 4)
 
