@@ -45,7 +45,6 @@ Namespace Microsoft.Web.WebView2.WinForms
                 Return history(current)
             End Get
             Set(value As Uri)
-                If value Is Nothing Then Throw New ArgumentNullException(NameOf(value))
                 history.RemoveRange(current + 1, history.Count - current - 1)
                 history.Add(value)
                 ShowEntry(current + 1)
