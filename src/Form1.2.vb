@@ -150,12 +150,12 @@ Partial Public Class Form1
             Dim randomgen As New Random()
             Do
                 ' The upper bound is exclusive, so values run from 1 to TextBox1 minus 1. The loop
-                ' ends only after three distinct values are found, so TextBox1 must be at least 4.
-                ' Non-numeric text throws here, and the Catch below leaves the previous problem on
-                ' screen.
+                ' ends after three distinct values are found, or once every value in that range is
+                ' drawn. Non-numeric text throws here, and so does a range with fewer than two
+                ' values; the Catch below then leaves the previous problem on screen.
                 Dim value As Integer = randomgen.Next(1, TextBox1.Text)
                 If Not tal.Contains(value) Then tal.Add(value)
-            Loop Until tal.Count = 3
+            Loop Until tal.Count = 3 OrElse tal.Count >= TextBox1.Text - 1
             Label1.Text = tal(0).ToString
             Label3.Text = tal(1).ToString
             Label6.Text = Label1.Text + Label2.Text + Label3.Text

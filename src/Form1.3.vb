@@ -22,10 +22,8 @@ Partial Public Class Form1
             RichTextBox1.ScrollToCaret()
 
 
-            ' The text of TextBox10 is prefixed with no separator added. A folder such as C:\Res\
-            ' must therefore end with a backslash. Without it, the folder name becomes the start
-            ' of the file name.
-            Using outputFile As StreamWriter = File.CreateText(TextBox10.Text & Date.Now.ToString("yyyy-MMMM-dd HH \h mm \m s \s") & ".txt")
+            ' The file goes into the folder in TextBox10, such as C:\Res\ or C:\Res.
+            Using outputFile As StreamWriter = File.CreateText(Path.Combine(TextBox10.Text, Date.Now.ToString("yyyy-MMMM-dd HH \h mm \m s \s") & ".txt"))
 
                 ' The summary lines were appended above, so the file holds the log plus the
                 ' summary.
@@ -33,7 +31,7 @@ Partial Public Class Form1
                 outputFile.WriteLine(filestuff)
             End Using
         Catch ex As Exception
-
+            MsgBox("Resultatet kunde inte sparas: " & ex.Message, 0, "ERROR Spara")
 
         End Try
 

@@ -39,6 +39,13 @@ Public Class SessionTests
                 Assert.NotEqual(form.Label1.Text, form.Label3.Text)
                 Assert.Equal(form.Label1.Text & form.Label2.Text & form.Label3.Text, form.Label6.Text)
             Next
+            ' A Tal of 3 leaves only 1 and 2 to draw, and the problem is made of them.
+            form.Label6.Text = ""
+            form.TextBox1.Text = "3"
+            Dim worker As New Threading.Thread(Sub() form.Button2.PerformClick()) With {.IsBackground = True}
+            worker.Start()
+            Assert.True(worker.Join(5000), "Button2 never ends with Tal 3")
+            Assert.Matches("^(1.2|2.1)$", form.Label6.Text)
             ' A Tal that is no number leaves the problem on screen.
             Dim shown = form.Label6.Text
             form.TextBox1.Text = "tio"
@@ -114,6 +121,15 @@ Public Class SessionTests
             Assert.Matches("/\d{4}-\w+-\d{2} \d{2} h \d{2} m \d{1,2} s\.txt$", saved)
             Assert.Contains(vbLf & "Time: " & form.Label22.Text & vbLf & "Facit Antal fel: 2 Av: 5" & vbLf & vbLf & "Slut ( Du måste ladda om för att försätta. )" & vbLf & "Resultatet sparas automatiskt som: ", Log(form))
             Assert.Equal(Log(form) & vbLf, File.ReadAllText(saved).Replace(vbCr, ""))
+
+            ' A folder written without the closing backslash still takes the file.
+            Dim other = NewFolder().TrimEnd("\"c)
+            form.TextBox10.Text = other
+            form.Button10.PerformClick()
+            Assert.Single(Directory.GetFiles(other))
+            ' A folder that is not there is reported, not passed over.
+            form.TextBox10.Text = Path.Combine(Temp, "saknas") & "\"
+            Assert.StartsWith("Resultatet kunde inte sparas: ", MessageOf(Sub() form.Button10.PerformClick()))
         End Using
     End Sub
 
