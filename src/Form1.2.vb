@@ -6,7 +6,7 @@ Partial Public Class Form1
     Private Sub Form1_Load(ByVal sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Me.WindowState = FormWindowState.Maximized
-            RichTextBox2.Location = New Point((Panel1.Width - Panel1.Width) \ 2)
+            RichTextBox2.Location = New Point((Panel1.Width - RichTextBox2.Width) \ 2)
             ToolStripButton8.PerformClick()
             ToolStripButton4.PerformClick()
             RichTextBox1.ReadOnly = True
@@ -141,8 +141,9 @@ Partial Public Class Form1
 
     Private Sub Button2_Click(ByVal sender As Object, e As EventArgs) Handles Button2.Click
         Try
-            Dim tali As String = TextBox2.Text
-            ' Shuffles the characters of TextBox2 and keeps one of them as the operator.
+            Dim tali As String = New String(TextBox2.Text.Where(Function(c) "+-*/".Contains(c)).ToArray())
+            ' Shuffles the operator characters of TextBox2, passing over any other such as a space or
+            ' comma, and keeps one of them as the operator.
             ' Random.Next(1, 2) always returns 1, so exactly one character is taken, and an empty
             ' TextBox2 gives an empty operator.
             Label2.Text = New String(tali.ToCharArray().OrderBy(Function() prng.Next()).Take(prng.Next(1, 2)).ToArray())
@@ -233,7 +234,7 @@ Partial Public Class Form1
                 q = RichTextBox1.Text.IndexOf("Fel", q) + 1
                 RichTextBox1.SelectionColor = Color.Red
             End While
-            ' q keeps the value left by the first loop.
+            q = 0
             While q < RichTextBox1.Text.LastIndexOf("Rätt") + 1
                 RichTextBox1.Select(RichTextBox1.Find("Rätt", q, RichTextBox1.TextLength, 0), 4)
 
@@ -284,9 +285,8 @@ Partial Public Class Form1
         Try
 
 
-            ' A length check rather than a numeric one, so any single character is rejected and
-            ' any two characters pass.
-            If (TextBox7.Text.Length < 2) Then
+            ' Tal must be a number of at least 10.
+            If Not IsNumeric(TextBox7.Text) OrElse TextBox7.Text < 10 Then
 
                 MsgBox("För lågt nummer lägsta är 10 <!")
             Else
@@ -344,6 +344,7 @@ Partial Public Class Form1
             File.AppendAllLines(fullPath, New String() {"Title#" + "Code#"})
 
         Catch ex As Exception
+            MsgBox("Filen kunde inte skapas: " & ex.Message, 0, "ERROR Skapa")
 
         End Try
     End Sub
