@@ -369,7 +369,7 @@ Partial Public Class Form1
     Private Sub ToolStripButton19_Click(sender As Object, e As EventArgs) Handles ToolStripButton19.Click
         Try
 
-            WebView24.Update()
+            WebView24.Reload()
         Catch ex As Exception
         End Try
     End Sub
@@ -383,7 +383,7 @@ Partial Public Class Form1
 
     Private Sub ToolStripButton24_Click(sender As Object, e As EventArgs) Handles ToolStripButton24.Click
         Try
-            WebView24.Source = New Uri("https://www.google.se/search?q=" + ToolStripComboBox1.Text)
+            WebView24.Source = New Uri("https://www.google.se/search?q=" + Uri.EscapeDataString(ToolStripComboBox1.Text))
         Catch ex As Exception
         End Try
     End Sub
@@ -416,10 +416,9 @@ Partial Public Class Form1
             ' The address comes from the prov setting. The response must have at least three
             ' lines.
             Dim url As String = My.Settings.prov
-            Dim client As New WebClient()
-
-            Dim rspnskey As New StreamReader(client.OpenRead(url))
-            RichTextBox2.Text = rspnskey.ReadToEnd
+            Using client As New WebClient(), rspnskey As New StreamReader(client.OpenRead(url))
+                RichTextBox2.Text = rspnskey.ReadToEnd
+            End Using
             TextBox2.Text = RichTextBox2.Lines(0).ToString
             TextBox1.Text = RichTextBox2.Lines(1).ToString
             TextBox3.Text = RichTextBox2.Lines(2).ToString

@@ -59,6 +59,11 @@ Namespace Microsoft.Web.WebView2.WinForms
             If current < history.Count - 1 Then ShowEntry(current + 1)
         End Sub
 
+        ''' <summary>Shows the current page again, as a new navigation to it.</summary>
+        Public Sub Reload()
+            ShowEntry(current)
+        End Sub
+
         ''' <summary>Navigations complete at once here, so there is never one to stop.</summary>
         Public Sub [Stop]()
         End Sub
