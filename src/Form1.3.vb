@@ -38,9 +38,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Counts every occurrence of "Fel" in the log, including inside longer words. For example,
-    ''' "Fel x Fel" finds positions 1 and 7, then a search from 8 returns 0, giving 2. Empty text
-    ''' gives 0.
+    ''' Counts every " Fel " in the log, one for each wrong answer; a name such as Felix does not
+    ''' count. Empty text gives 0.
     ''' </summary>
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         Try
@@ -50,7 +49,7 @@ Partial Public Class Form1
             Do
                 ' InStr is 1-based and returns 0 when nothing is found. The next search starts one
                 ' past the last match, so no match is counted twice.
-                linecount = InStr(linecount + 1, RichTextBox1.Text, "Fel")
+                linecount = InStr(linecount + 1, RichTextBox1.Text, " Fel ")
                 ' Any nonzero Long converts to True here, so every found position counts.
                 If linecount Then
                     copycounter = copycounter + 1

@@ -110,7 +110,8 @@ Public Class SessionTests
     <Fact>
     Public Sub AutoSaveCountsTheErrorsAndWritesTheLogToMap()
         Dim map = NewFolder()
-        Using form = Start(map, fragor:="5")
+        ' The name in the log header holds "Fel" too, and is no error.
+        Using form = Start(map, fragor:="5", namn:="Felix")
             For i = 1 To 2
                 form.TextBox4.Text = "0"
                 form.Button1.PerformClick()

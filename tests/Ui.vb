@@ -32,10 +32,10 @@ Friend Module Ui
     End Function
 
     ''' <summary>Stores the settings that Setup stores, then shows a Form1.</summary>
-    Friend Function Start(Optional map As String = Nothing, Optional rakne As String = "+-*/", Optional tal As String = "99", Optional fragor As String = "5") As Form1
+    Friend Function Start(Optional map As String = Nothing, Optional rakne As String = "+-*/", Optional tal As String = "99", Optional fragor As String = "5", Optional namn As String = "Anna") As Form1
         Settings.Map = If(map, NewFolder())
         Settings.File = "facit"
-        Settings.Namn = "Anna"
+        Settings.Namn = namn
         Settings.ar = "9"
         Settings.Rakne = rakne
         Settings.Tal = tal
