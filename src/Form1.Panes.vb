@@ -27,8 +27,7 @@ Partial Public Class Form1
 
                 ' The summary lines were appended above, so the file holds the log plus the
                 ' summary.
-                Dim filestuff As String = RichTextBox1.Text
-                outputFile.WriteLine(filestuff)
+                outputFile.WriteLine(RichTextBox1.Text)
             End Using
         Catch ex As Exception
             MsgBox("Resultatet kunde inte sparas: " & ex.Message, 0, "ERROR Spara")
@@ -43,21 +42,21 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         Try
-            Dim linecount As Integer
-            Dim copycounter As Long = 0
-            linecount = 0
+            Dim position As Integer
+            Dim errorCount As Long = 0
+            position = 0
             Do
                 ' InStr is 1-based and returns 0 when nothing is found. The next search starts one
                 ' past the last match, so no match is counted twice.
-                linecount = InStr(linecount + 1, RichTextBox1.Text, " Fel ")
-                ' Any nonzero Long converts to True here, so every found position counts.
-                If linecount Then
-                    copycounter = copycounter + 1
+                position = InStr(position + 1, RichTextBox1.Text, " Fel ")
+                ' Any nonzero position converts to True here, so every match counts.
+                If position Then
+                    errorCount = errorCount + 1
                 End If
                 ' This runs on every pass. The last pass adds nothing, so the label ends with the
                 ' full count.
-                ToolStripLabel2.Text = "Facit Antal fel: " & copycounter & " Av: " & Label25.Text
-            Loop Until linecount = 0
+                ToolStripLabel2.Text = "Facit Antal fel: " & errorCount & " Av: " & Label25.Text
+            Loop Until position = 0
         Catch ex As Exception
         End Try
 
@@ -119,15 +118,15 @@ Partial Public Class Form1
 
     Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
         Try
-            Dim saveFileDialog1 As New SaveFileDialog
-            saveFileDialog1.Filter = "TXT files (.txt) |*.txt"
-            saveFileDialog1.FilterIndex = 2
+            Dim dialog As New SaveFileDialog
+            dialog.Filter = "TXT files (.txt) |*.txt"
+            dialog.FilterIndex = 2
             ' With False, the folder picked in the dialog becomes the current directory. A
             ' relative path in TextBox10 then resolves against that folder.
-            saveFileDialog1.RestoreDirectory = False
+            dialog.RestoreDirectory = False
 
-            If saveFileDialog1.ShowDialog() = DialogResult.OK Then
-                System.IO.File.WriteAllText(saveFileDialog1.FileName, RichTextBox1.Text)
+            If dialog.ShowDialog() = DialogResult.OK Then
+                System.IO.File.WriteAllText(dialog.FileName, RichTextBox1.Text)
             End If
         Catch ex As Exception
         End Try
@@ -163,10 +162,9 @@ Partial Public Class Form1
     Private Sub ToolStripButton9_Click(sender As Object, e As EventArgs) Handles ToolStripButton9.Click
         Try
             Panel3.Dock = DockStyle.None
-            ' Dividing by 1 keeps the full width difference, which the packed Point takes as x
-            ' with y 0. For example, Panel1 800 wide and Panel3 300 wide gives (500, 0), which is
-            ' flush right at the top.
-            Panel3.Location = New Point((Panel1.Width - Panel3.Width) \ 1)
+            ' The packed Point takes the full width difference as x with y 0. For example, Panel1
+            ' 800 wide and Panel3 300 wide gives (500, 0), which is flush right at the top.
+            Panel3.Location = New Point(Panel1.Width - Panel3.Width)
             Panel3.Height = 200
         Catch ex As Exception
         End Try
@@ -415,16 +413,15 @@ Partial Public Class Form1
             ' The address comes from the prov setting. The response must have at least three
             ' lines.
             Dim url As String = My.Settings.prov
-            Using client As New WebClient(), rspnskey As New StreamReader(client.OpenRead(url))
-                RichTextBox2.Text = rspnskey.ReadToEnd
+            Using client As New WebClient(), reader As New StreamReader(client.OpenRead(url))
+                RichTextBox2.Text = reader.ReadToEnd
             End Using
-            TextBox2.Text = RichTextBox2.Lines(0).ToString
-            TextBox1.Text = RichTextBox2.Lines(1).ToString
-            TextBox3.Text = RichTextBox2.Lines(2).ToString
+            TextBox2.Text = RichTextBox2.Lines(0)
+            TextBox1.Text = RichTextBox2.Lines(1)
+            TextBox3.Text = RichTextBox2.Lines(2)
         Catch ex As Exception
         End Try
 
-        'End of the procedure
     End Sub
 
     Private Sub ToolStripButton28_Click(sender As Object, e As EventArgs) Handles ToolStripButton28.Click

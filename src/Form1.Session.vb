@@ -126,8 +126,8 @@ Partial Public Class Form1
 
             ' The counter updates Label27, and Label27_TextChanged uses it to stop the session.
             Try
-                b += 1
-                Label27.Text = b
+                answerCount += 1
+                Label27.Text = answerCount
 
             Catch ex As Exception
 
@@ -141,12 +141,12 @@ Partial Public Class Form1
 
     Private Sub Button2_Click(ByVal sender As Object, e As EventArgs) Handles Button2.Click
         Try
-            Dim tali As String = New String(TextBox2.Text.Where(Function(c) "+-*/".Contains(c)).ToArray())
+            Dim operators As String = New String(TextBox2.Text.Where(Function(c) "+-*/".Contains(c)).ToArray())
             ' Shuffles the operator characters of TextBox2, passing over any other such as a space or
             ' comma, and keeps one of them as the operator.
             ' Random.Next(1, 2) always returns 1, so exactly one character is taken, and an empty
             ' TextBox2 gives an empty operator.
-            Label2.Text = New String(tali.ToCharArray().OrderBy(Function() prng.Next()).Take(prng.Next(1, 2)).ToArray())
+            Label2.Text = New String(operators.OrderBy(Function() prng.Next()).Take(prng.Next(1, 2)).ToArray())
             Dim tal As New List(Of Integer)
             Dim randomgen As New Random()
             Do
@@ -182,12 +182,11 @@ Partial Public Class Form1
     Private Sub Timer1_Tick(ByVal sender As Object, e As EventArgs) Handles Timer1.Tick
 
         Try
-            Dim tempLength = New TimeSpan()
-            tempLength = Now - dt
+            Dim elapsed = Now - startTime
             ' TotalHours is floored rather than taking Hours, so a session longer than a day
             ' shows, for example, 25:03:07.
-            Label10.Text = String.Format("{0:00}:{1:00}:{2:00}", Math.Floor(tempLength.TotalHours), tempLength.Minutes, tempLength.Seconds)
-            Label22.Text = String.Format("{0:00}:{1:00}:{2:00}", Math.Floor(tempLength.TotalHours), tempLength.Minutes, tempLength.Seconds)
+            Label10.Text = String.Format("{0:00}:{1:00}:{2:00}", Math.Floor(elapsed.TotalHours), elapsed.Minutes, elapsed.Seconds)
+            Label22.Text = String.Format("{0:00}:{1:00}:{2:00}", Math.Floor(elapsed.TotalHours), elapsed.Minutes, elapsed.Seconds)
         Catch ex As Exception
         End Try
     End Sub
@@ -219,10 +218,9 @@ Partial Public Class Form1
     Private Sub Button3_Click(ByVal sender As Object, e As EventArgs) Handles Button3.Click
         Try
             Dim q As Integer = 0
-            Dim Ok As String = RichTextBox1.Text
             ' Assigning the text back to itself drops all existing formatting, so the colours
             ' below are applied from scratch on every call.
-            RichTextBox1.Text = Ok
+            RichTextBox1.Text = RichTextBox1.Text
 
 
             ' Find gives the next occurrence at or after q, which is then selected. Moving q one
@@ -252,7 +250,7 @@ Partial Public Class Form1
     Private Sub Button4_Click(ByVal sender As Object, e As EventArgs) Handles Button4.Click
         Try
             ' The start time used by Timer1_Tick. It is reset on every click.
-            dt = Now
+            startTime = Now
             Timer1.Start()
         Catch ex As Exception
         End Try
@@ -325,7 +323,6 @@ Partial Public Class Form1
                 ' The trailing backslash matters because Form1_Load builds the log path by plain
                 ' concatenation of Map, File and ".txt".
                 TextBox10.Text = fbd.SelectedPath + "\"
-                Dim root = fbd.RootFolder
             End If
 
         Catch ex As Exception

@@ -32,9 +32,9 @@ Partial Public Class Form1
     Const minChars = 1
     Const maxChars = 1
     ''' <summary>
-    ''' Holds DateTime.MinValue until assigned.
+    ''' The start of the timer shown in Label10 and Label22; DateTime.MinValue until assigned.
     ''' </summary>
-    Dim dt As DateTime
+    Dim startTime As DateTime
     ''' <summary>
     ''' Nothing until assigned, which is not the same as an empty string.
     ''' </summary>
@@ -46,7 +46,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' The number of answers given, shown in Label27.
     ''' </summary>
-    Dim b As Integer
+    Dim answerCount As Integer
     ''' <summary>
     ''' Shared, so one generator is created per process and every Form1 instance draws from the same
     ''' sequence. Random is not thread-safe, so call it from one thread only.
