@@ -30,7 +30,7 @@ Partial Public Class Form1
                 outputFile.WriteLine(RichTextBox1.Text)
             End Using
         Catch ex As Exception
-            MsgBox("Resultatet kunde inte sparas: " & ex.Message, 0, "ERROR Spara")
+            MsgBox("Resultatet kunde inte sparas: " & ex.Message, MsgBoxStyle.OkOnly, "ERROR Spara")
 
         End Try
 

@@ -68,7 +68,7 @@ Partial Public Class Form1
             ' When any required setting is empty, the settings panel is shown on top. A problem is
             ' still generated below.
             If TextBox10.Text = String.Empty Or TextBox5.Text = String.Empty Or TextBox6.Text = String.Empty Or TextBox7.Text = String.Empty Then
-                MsgBox("Textfälten måste innehålla någonting !", 0, "ERROR Textfälten")
+                MsgBox("Textfälten måste innehålla någonting !", MsgBoxStyle.OkOnly, "ERROR Textfälten")
                 TextBox10.BackColor = Color.LightGray
                 TextBox5.BackColor = Color.LightGray
                 TextBox6.BackColor = Color.LightGray
@@ -226,7 +226,7 @@ Partial Public Class Form1
             ' Find gives the next occurrence at or after q, which is then selected. Moving q one
             ' past that match lets the loop stop after the last occurrence.
             While q < RichTextBox1.Text.LastIndexOf("Fel") + 1
-                RichTextBox1.Select(RichTextBox1.Find("Fel", q, RichTextBox1.TextLength, 0), 3)
+                RichTextBox1.Select(RichTextBox1.Find("Fel", q, RichTextBox1.TextLength, RichTextBoxFinds.None), 3)
 
                 RichTextBox1.SelectionBackColor = Color.Transparent
                 q = RichTextBox1.Text.IndexOf("Fel", q) + 1
@@ -234,7 +234,7 @@ Partial Public Class Form1
             End While
             q = 0
             While q < RichTextBox1.Text.LastIndexOf("Rätt") + 1
-                RichTextBox1.Select(RichTextBox1.Find("Rätt", q, RichTextBox1.TextLength, 0), 4)
+                RichTextBox1.Select(RichTextBox1.Find("Rätt", q, RichTextBox1.TextLength, RichTextBoxFinds.None), 4)
 
                 RichTextBox1.SelectionBackColor = Color.Transparent
                 q = RichTextBox1.Text.IndexOf("Rätt", q) + 1
@@ -341,7 +341,7 @@ Partial Public Class Form1
             File.AppendAllLines(fullPath, New String() {"Title#" + "Code#"})
 
         Catch ex As Exception
-            MsgBox("Filen kunde inte skapas: " & ex.Message, 0, "ERROR Skapa")
+            MsgBox("Filen kunde inte skapas: " & ex.Message, MsgBoxStyle.OkOnly, "ERROR Skapa")
 
         End Try
     End Sub
